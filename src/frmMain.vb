@@ -1,0 +1,41 @@
+Public Class frmMain
+
+    ''' <summary>
+    ''' Empty or non-numeric inches text throws an InvalidCastException when it is converted to
+    ''' Double.
+    ''' </summary>
+    Private Sub btnConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert.Click
+        'steps: get data, validate data, calculate, display, notify
+
+        'Declare variables
+        Dim decIn As Double
+        Dim strFN As String
+        Dim strLN As String
+        Dim decConv As Double
+
+        'Retrieve data from controls
+        decIn = txtInches.Text
+        strFN = txtFirstName.Text
+        strLN = txtLastName.Text
+
+
+        'Determine what conversion to use, decConv can be centimeters or furlongs
+        If rbtFurlongs.Checked = True Then
+            ' One furlong is 7920 inches, so this is 1/7920; entering 7920 gives about 1.
+            decConv = 0.000126262626
+        Else
+            decConv = 2.54
+        End If
+        'Displaying converted answer
+        txtCentimeters.Text = decIn * decConv
+
+        'Displaying the full name
+        txtFullName.Text = strFN & " " & strLN
+
+    End Sub
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Start with centimeters picked, matching the Else branch default.
+        rbtCentimeters.Checked = True
+
+    End Sub
+End Class
