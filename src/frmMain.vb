@@ -1,8 +1,7 @@
 Public Class frmMain
 
     ''' <summary>
-    ''' Empty or non-numeric inches text throws an InvalidCastException when it is converted to
-    ''' Double.
+    ''' Empty or non-numeric inches text shows a message and converts nothing.
     ''' </summary>
     Private Sub btnConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert.Click
         'steps: get data, validate data, calculate, display, notify
@@ -12,6 +11,12 @@ Public Class frmMain
         Dim strFN As String
         Dim strLN As String
         Dim decConv As Double
+
+        'Validate data
+        If Not IsNumeric(txtInches.Text) Then
+            MsgBox("Please enter a number of inches.")
+            Exit Sub
+        End If
 
         'Retrieve data from controls
         decIn = txtInches.Text

@@ -50,8 +50,17 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub EmptyInchesThrowsInvalidCast()
-        Assert.Throws(Of InvalidCastException)(Function() Convert(""))
+    Public Sub NonNumericInchesShowsMessageAndNoAnswer()
+        Dim message As Form = Nothing
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        message = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(open) TypeOf open IsNot frmMain)
+                                        If message IsNot Nothing Then message.Close() : closer.Stop()
+                                    End Sub
+            closer.Start()
+            Assert.Equal("", Convert("ten"))
+        End Using
+        Assert.NotNull(message)
     End Sub
 
     <Fact>
