@@ -7,10 +7,10 @@ Public Class frmMain
         'steps: get data, validate data, calculate, display, notify
 
         'Declare variables
-        Dim decIn As Double
+        Dim dblIn As Double
         Dim strFN As String
         Dim strLN As String
-        Dim decConv As Double
+        Dim dblConv As Double
 
         'Validate data
         If Not IsNumeric(txtInches.Text) Then
@@ -19,20 +19,20 @@ Public Class frmMain
         End If
 
         'Retrieve data from controls
-        decIn = txtInches.Text
+        dblIn = txtInches.Text
         strFN = txtFirstName.Text
         strLN = txtLastName.Text
 
 
-        'Determine what conversion to use, decConv can be centimeters or furlongs
+        'Determine what conversion to use, dblConv can be centimeters or furlongs
         If rbtFurlongs.Checked = True Then
             ' One furlong is 7920 inches, so this is 1/7920; entering 7920 gives about 1.
-            decConv = 0.000126262626
+            dblConv = 0.000126262626
         Else
-            decConv = 2.54
+            dblConv = 2.54
         End If
         'Displaying converted answer
-        txtCentimeters.Text = decIn * decConv
+        txtCentimeters.Text = dblIn * dblConv
 
         'Displaying the full name
         txtFullName.Text = strFN & " " & strLN
