@@ -22,7 +22,7 @@ Partial Class frmMain
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txtCentimeters = New System.Windows.Forms.TextBox()
+        Me.txtAnswer = New System.Windows.Forms.TextBox()
         Me.gbxConversion = New System.Windows.Forms.GroupBox()
         Me.lblAnswer = New System.Windows.Forms.Label()
         Me.lblInches = New System.Windows.Forms.Label()
@@ -43,17 +43,17 @@ Partial Class frmMain
         Me.gbxOptions.SuspendLayout()
         Me.SuspendLayout()
         '
-        'txtCentimeters
+        'txtAnswer
         '
-        Me.txtCentimeters.Enabled = False
-        Me.txtCentimeters.Location = New System.Drawing.Point(64, 54)
-        Me.txtCentimeters.Name = "txtCentimeters"
-        Me.txtCentimeters.Size = New System.Drawing.Size(145, 20)
-        Me.txtCentimeters.TabIndex = 8
+        Me.txtAnswer.Enabled = False
+        Me.txtAnswer.Location = New System.Drawing.Point(64, 54)
+        Me.txtAnswer.Name = "txtAnswer"
+        Me.txtAnswer.Size = New System.Drawing.Size(145, 20)
+        Me.txtAnswer.TabIndex = 8
         '
         'gbxConversion
         '
-        Me.gbxConversion.Controls.Add(Me.txtCentimeters)
+        Me.gbxConversion.Controls.Add(Me.txtAnswer)
         Me.gbxConversion.Controls.Add(Me.lblAnswer)
         Me.gbxConversion.Controls.Add(Me.lblInches)
         Me.gbxConversion.Controls.Add(Me.txtInches)
@@ -215,7 +215,7 @@ Partial Class frmMain
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txtCentimeters As System.Windows.Forms.TextBox
+    Friend WithEvents txtAnswer As System.Windows.Forms.TextBox
     Friend WithEvents gbxConversion As System.Windows.Forms.GroupBox
     Friend WithEvents lblAnswer As System.Windows.Forms.Label
     Friend WithEvents lblInches As System.Windows.Forms.Label

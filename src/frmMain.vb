@@ -32,7 +32,7 @@ Public Class frmMain
             dblConv = 2.54
         End If
         'Displaying converted answer
-        txtCentimeters.Text = dblIn * dblConv
+        txtAnswer.Text = dblIn * dblConv
 
         'Displaying the full name
         txtFullName.Text = strFN & " " & strLN

@@ -16,7 +16,7 @@ Public Class frmMainTests
             If furlongs Then CType(Box(form, "rbtFurlongs"), RadioButton).Checked = True
             Box(form, "txtInches").Text = inches
             CType(Box(form, "btnConvert"), Button).PerformClick()
-            Return Box(form, "txtCentimeters").Text
+            Return Box(form, "txtAnswer").Text
         End Using
     End Function
 
